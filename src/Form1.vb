@@ -18,7 +18,7 @@ Public Class Form1
     Public Shared DateiName As String = "ReptimeData.xls"
     Public Shared FileIniDatei As String = "/temp/ReptimeData.ini"
 
-    Public Shared vbESC As Char = Chr(&H1B)
+    Public Shared vbESC As Char = Chr(Keys.Escape)
     Public Shared FileSerialNo As String = "/windows/AesProgC923"
     Public Shared FileSerialNoDigits As String = "C9"
     Public Shared GB_User As String = "HC"
