@@ -32,12 +32,10 @@ Public Class Form2_Data
     End Sub
 
     Private Sub TB_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.GotFocus, TextBox2.GotFocus, TextBox3.GotFocus, TextBox4.GotFocus
-        Dim Ctrl As TextBox = (CType(sender, TextBox))
-        Ctrl.BackColor = Color.Yellow
+        CType(sender, TextBox).BackColor = Color.Yellow
     End Sub
     Private Sub TB_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.Validated, TextBox2.Validated, TextBox3.Validated, TextBox4.Validated
-        Dim Ctrl As TextBox = (CType(sender, TextBox))
-        Ctrl.BackColor = Color.White
+        CType(sender, TextBox).BackColor = Color.White
     End Sub
     Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         Select Case e.KeyChar
